@@ -8,7 +8,7 @@ Partial Public Class webstartimgs
 
     Sub Form_Load(sender As Object, e As EventArgs)
         ' Read on every load, so links.conf edits apply when the window next opens.
-        Variables.webstart = Variables._computer.FileSystem.ReadAllText("" & Application.StartupPath & "\textures\links.conf", System.Text.Encoding.UTF8)
-        webBrowser1.Navigate("" & Variables.webstart & "")
+        Variables.webstart = Variables._computer.FileSystem.ReadAllText(Application.StartupPath & "\textures\links.conf", System.Text.Encoding.UTF8)
+        webBrowser1.Navigate(Variables.webstart)
     End Sub
 End Class
